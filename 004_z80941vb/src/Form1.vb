@@ -20,9 +20,10 @@ Public Class Form1
 #Region "Responsing"
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        Scan_DI()
         Scan_Properties()
+        Scan_DI()
         ' switch_step reads step_switch, so it must run after both scans have refreshed it.
+        ' Scan_DI runs second so that its emergency -1 is not overwritten by register 17.
         switch_step()
 
     End Sub

@@ -1,3 +1,6 @@
+''' <summary>
+''' Form1.Designer.vb declares the Form base class and the window layout.
+''' </summary>
 Public Class Form1
     ''' <summary>
     ''' Holds the value of register 18, or -1 while the emergency coil is set.

@@ -1,5 +1,6 @@
 using System;
 using System.Windows.Forms;
+using Z_8094_3vb;
 
 namespace z8094_3
 {
