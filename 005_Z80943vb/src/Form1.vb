@@ -128,6 +128,7 @@ Public Class Form1
 
         line = New Pen(Color.Blue) ' create pen color  is blue
         g.DrawLine(line, cur_x, cur_y, next_x, next_y) ' draw line
+        line.Dispose() ' del pen 
         ' Drawing on img does not reach the screen until the picture box repaints.
         pictureBox1.Refresh() ' refrech picture
 
