@@ -10,11 +10,10 @@ namespace z8094_02.Properties {
         [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Advanced)]
         public static ResourceManager ResourceManager {
             get {
-                if ((object)(_resMgr) == null) {
+                if (_resMgr == null) {
                     // The base name must match the embedded resource's manifest name, or lookups
                     // throw MissingManifestResourceException.
-                    ResourceManager temp = new ResourceManager("z8094_02.Properties.Resources", typeof(Resources).Assembly);
-                    _resMgr = temp;
+                    _resMgr = new ResourceManager("z8094_02.Properties.Resources", typeof(Resources).Assembly);
                 }
                 return _resMgr;
             }
