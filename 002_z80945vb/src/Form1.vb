@@ -125,7 +125,7 @@ Public Class Form1
         End Select
     End Sub
     Private step_motion As Int32
-    Private Sub button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button2.Click
+    Private Sub button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button2.Click
         Quicker.UserShare.UserSetCoil(Convert.ToUInt16(21), CByte(1))  '--enable motion
         Dim emgState As Byte
         Quicker.UserShare.UserGetCoil(Convert.ToUInt16(20), emgState)

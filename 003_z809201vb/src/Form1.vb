@@ -84,7 +84,7 @@ Public Class Form1
         Timer1.Enabled = True
     End Sub
 
-    Private Sub button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button1.Click
+    Private Sub button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button1.Click
         ' This form only ever writes 1 to coil 1 and never clears it.
         Call UserShare.UserSetCoil(Convert.ToUInt16(1), 1)
     End Sub
